@@ -1,0 +1,34 @@
+Public Class frmCities
+
+    Private Sub frmCities_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.CitiesTableAdapter.Fill(Me.MEGACITIESDataSet.Cities)
+
+        NameTextBox.SelectionStart = 0
+    End Sub
+
+    Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
+
+        ' Commit the pending text box edit first, or Update misses it.
+        Me.BindingSource1.EndEdit()
+        Me.CitiesTableAdapter.Update(Me.MEGACITIESDataSet.Cities)
+
+    End Sub
+
+    Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
+
+        Dim strPreviousCity As String
+
+        ' Kept so a failed search can return here.
+        strPreviousCity = NameTextBox.Text
+
+        BindingSource1.Position = BindingSource1.Find("name", txtCity.Text)
+
+        ' Find returns -1 when nothing matches, which leaves the form on some other record, so the
+        ' shown name is compared instead.
+        If NameTextBox.Text <> txtCity.Text Then
+            MessageBox.Show("City not found.")
+            BindingSource1.Position = BindingSource1.Find("name", strPreviousCity)
+        End If
+    End Sub
+
+End Class
