@@ -8,10 +8,21 @@ Public Class frmCities
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
 
-        ' Commit the pending text box edit first, or Update misses it.
+        ' Commit the pending text box edit first, or Update misses it: ValidateChildren writes the boxes
+        ' into the row, since Mono's EndEdit does not, and EndEdit ends the row's edit.
+        Me.ValidateChildren()
         Me.BindingSource1.EndEdit()
         Me.CitiesTableAdapter.Update(Me.MEGACITIESDataSet.Cities)
 
+    End Sub
+
+    Private Sub BindingSource1_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles BindingSource1.ListChanged
+
+        ' Mono's BindingSource stays on the shown city after AddNew, so move to the new row, as
+        ' .NET does, before the user fills it in.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(BindingSource1(e.NewIndex), DataRowView).IsNew Then
+            BindingSource1.Position = e.NewIndex
+        End If
     End Sub
 
     Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
