@@ -32,6 +32,15 @@ Public Class Program003Tests
     End Sub
 
     <Fact>
+    Sub ProcessReportsACountThatIsNotANumber()
+        Using form = LoggedIn("ann")
+            form.txtNumItems.Text = "three"
+            Assert.Equal("|Please enter the number of items.", MessageShownBy(AddressOf form.btnProcess.PerformClick))
+            Assert.Equal("", form.txtTotalCost.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Sub LogOutClosesTheOrderForm()
         Dim form = LoggedIn("ann")
         form.btnLogOut.PerformClick()

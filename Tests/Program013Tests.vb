@@ -54,4 +54,24 @@ Public Class Program013Tests
         Assert.Equal("Peru|8.9|9.9", String.Join("|", lima.country, lima.pop2010, lima.pop2015))
         Assert.Equal(23, cities.Count)
     End Sub
+
+    <Fact>
+    Sub SaveReportsANewCityThatIsAlreadyThereAndSavesItOnceRenamed()
+        NewFolderWithDatabase()
+        Using form As New WindowsApplication1.frmCities()
+            form.Show()
+            form.BindingNavigatorAddNewItem.PerformClick()
+            form.NameTextBox.Text = "Cairo"
+            form.CountryTextBox.Text = "Peru"
+            form.Pop2010TextBox.Text = "8.9"
+            form.Pop2015TextBox.Text = "9.9"
+            Assert.Contains("'Cairo'", MessageShownBy(AddressOf form.btnUpdate.PerformClick))
+            form.NameTextBox.Text = "Lima"
+            form.btnUpdate.PerformClick()
+        End Using
+        Dim cities As New WindowsApplication1.MEGACITIESDataSet.CitiesDataTable()
+        Dim adapter As New WindowsApplication1.MEGACITIESDataSetTableAdapters.CitiesTableAdapter()
+        adapter.Fill(cities)
+        Assert.Equal("Peru", cities.FindByname("Lima").country)
+    End Sub
 End Class

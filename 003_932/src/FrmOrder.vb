@@ -15,7 +15,11 @@ Public Class frmOrder
         'txtTotalCost box.
         Dim numItems As Integer 'numItems would have issues if it was a string type
         Dim totalCost As Double 'totalCost would have issues if it was a string type
-        ' CInt throws if the text is not a number.
+        ' CInt throws if the text is not a number, so such a count is reported instead.
+        If Not IsNumeric(txtNumItems.Text) Then
+            MessageBox.Show("Please enter the number of items.")
+            Exit Sub
+        End If
         numItems = CInt(txtNumItems.Text)
         ' Each item costs 20 plus a flat 8, so 3 items gives 68.
         totalCost = (numItems * 20) + 8

@@ -11,11 +11,14 @@ Public Class frmGrades
     Private Sub btnEnter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnter.Click
 
         'When enter information button is pressed, assign name, masked SSN, and midterm/final grades to pupil
+        ' CDbl throws on empty or non-numeric text, so such grades are reported before pupil is replaced.
+        If Not IsNumeric(txtMidterm.Text) OrElse Not IsNumeric(txtFinal.Text) Then
+            MessageBox.Show("Please enter numbers for the midterm and final grades.")
+            Exit Sub
+        End If
         pupil = New Student()
         pupil.Name = txtName.Text
         pupil.SocSecNum = mtxtSSN.Text
-        ' CDbl throws on empty or non-numeric text, leaving pupil as a new Student whose unparsed
-        ' scores stay 0 and whose input boxes are not cleared.
         pupil.Midterm = CDbl(txtMidterm.Text)
         pupil.Final = CDbl(txtFinal.Text)
 
@@ -32,7 +35,11 @@ Public Class frmGrades
 
         'When display grades button is pressed, assign Person name, SSN, and semester letter grade
         Dim students(0) As Person
-        ' pupil is Nothing until Enter Information has run once, so clicking Display first throws.
+        ' pupil is Nothing until Enter Information has run once.
+        If pupil Is Nothing Then
+            MessageBox.Show("Please enter a student's information first.")
+            Exit Sub
+        End If
         students(0).name = pupil.Name
         students(0).socSecNum = pupil.SocSecNum
         students(0).semGrade = pupil.CalcSemGrade()

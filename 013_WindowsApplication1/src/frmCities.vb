@@ -11,7 +11,14 @@ Public Class frmCities
         ' Commit the pending text box edit first, or Update misses it: ValidateChildren writes the boxes
         ' into the row, since Mono's EndEdit does not, and EndEdit ends the row's edit.
         Me.ValidateChildren()
-        Me.BindingSource1.EndEdit()
+        ' A new city whose name is missing or already in the table can't end its edit; say why, and
+        ' keep the row so the user can correct it and save again.
+        Try
+            Me.BindingSource1.EndEdit()
+        Catch ex As System.Data.DataException
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
         Me.CitiesTableAdapter.Update(Me.MEGACITIESDataSet.Cities)
 
     End Sub
@@ -35,8 +42,8 @@ Public Class frmCities
         BindingSource1.Position = BindingSource1.Find("name", txtCity.Text)
 
         ' Find returns -1 when nothing matches, which leaves the form on some other record, so the
-        ' shown name is compared instead.
-        If NameTextBox.Text <> txtCity.Text Then
+        ' shown name is compared instead, ignoring case as Find does.
+        If String.Compare(NameTextBox.Text, txtCity.Text, True) <> 0 Then
             MessageBox.Show("City not found.")
             BindingSource1.Position = BindingSource1.Find("name", strPreviousCity)
         End If
