@@ -2,6 +2,23 @@ Imports Xunit
 
 Public Class Program013Tests
 
+    ''' <summary>Adds a new city of Peru, named name, through the navigator and fills in its boxes.</summary>
+    Private Shared Sub AddCity(ByVal form As WindowsApplication1.frmCities, ByVal name As String)
+        form.BindingNavigatorAddNewItem.PerformClick()
+        form.NameTextBox.Text = name
+        form.CountryTextBox.Text = "Peru"
+        form.Pop2010TextBox.Text = "8.9"
+        form.Pop2015TextBox.Text = "9.9"
+    End Sub
+
+    ''' <summary>The Cities table as MEGACITIES.db holds it now.</summary>
+    Private Shared Function SavedCities() As WindowsApplication1.MEGACITIESDataSet.CitiesDataTable
+        Dim cities As New WindowsApplication1.MEGACITIESDataSet.CitiesDataTable()
+        Dim adapter As New WindowsApplication1.MEGACITIESDataSetTableAdapters.CitiesTableAdapter()
+        adapter.Fill(cities)
+        Return cities
+    End Function
+
     <Fact>
     Sub NavigatorMovesThroughTheCities()
         NewFolderWithDatabase()
@@ -39,16 +56,10 @@ Public Class Program013Tests
         Using form As New WindowsApplication1.frmCities()
             form.Show()
             form.BindingNavigatorDeleteItem.PerformClick()
-            form.BindingNavigatorAddNewItem.PerformClick()
-            form.NameTextBox.Text = "Lima"
-            form.CountryTextBox.Text = "Peru"
-            form.Pop2010TextBox.Text = "8.9"
-            form.Pop2015TextBox.Text = "9.9"
+            AddCity(form, "Lima")
             form.btnUpdate.PerformClick()
         End Using
-        Dim cities As New WindowsApplication1.MEGACITIESDataSet.CitiesDataTable()
-        Dim adapter As New WindowsApplication1.MEGACITIESDataSetTableAdapters.CitiesTableAdapter()
-        adapter.Fill(cities)
+        Dim cities = SavedCities()
         Assert.Null(cities.FindByname("Tokyo"))
         Dim lima = cities.FindByname("Lima")
         Assert.Equal("Peru|8.9|9.9", String.Join("|", lima.country, lima.pop2010, lima.pop2015))
@@ -60,18 +71,12 @@ Public Class Program013Tests
         NewFolderWithDatabase()
         Using form As New WindowsApplication1.frmCities()
             form.Show()
-            form.BindingNavigatorAddNewItem.PerformClick()
-            form.NameTextBox.Text = "Cairo"
-            form.CountryTextBox.Text = "Peru"
-            form.Pop2010TextBox.Text = "8.9"
-            form.Pop2015TextBox.Text = "9.9"
+            AddCity(form, "Cairo")
             Assert.Contains("'Cairo'", MessageShownBy(AddressOf form.btnUpdate.PerformClick))
             form.NameTextBox.Text = "Lima"
             form.btnUpdate.PerformClick()
         End Using
-        Dim cities As New WindowsApplication1.MEGACITIESDataSet.CitiesDataTable()
-        Dim adapter As New WindowsApplication1.MEGACITIESDataSetTableAdapters.CitiesTableAdapter()
-        adapter.Fill(cities)
+        Dim cities = SavedCities()
         Assert.Equal("Peru", cities.FindByname("Lima").country)
     End Sub
 End Class
