@@ -10,7 +10,7 @@ Partial Class frmGrades
         End If
         MyBase.Dispose(disposing)
     End Sub
-    Friend WithEvents m As System.Windows.Forms.Label
+    Friend WithEvents lblFinal As System.Windows.Forms.Label
     Friend WithEvents lblName As System.Windows.Forms.Label
     Friend WithEvents lblSSN As System.Windows.Forms.Label
     Friend WithEvents lblMidterm As System.Windows.Forms.Label
@@ -32,7 +32,7 @@ Partial Class frmGrades
         Me.lblName = New System.Windows.Forms.Label
         Me.lblSSN = New System.Windows.Forms.Label
         Me.btnQuit = New System.Windows.Forms.Button
-        Me.m = New System.Windows.Forms.Label
+        Me.lblFinal = New System.Windows.Forms.Label
         Me.mtxtSSN = New System.Windows.Forms.MaskedTextBox
         Me.txtName = New System.Windows.Forms.TextBox
         Me.txtMidterm = New System.Windows.Forms.TextBox
@@ -93,15 +93,15 @@ Partial Class frmGrades
         Me.btnQuit.TabIndex = 10
         Me.btnQuit.Text = "&Quit"
         '
-        'm
+        'lblFinal
         '
-        Me.m.AutoSize = True
-        Me.m.Location = New System.Drawing.Point(256, 40)
-        Me.m.Margin = New System.Windows.Forms.Padding(3, 3, 2, 3)
-        Me.m.Name = "m"
-        Me.m.Size = New System.Drawing.Size(32, 13)
-        Me.m.TabIndex = 6
-        Me.m.Text = "Final:"
+        Me.lblFinal.AutoSize = True
+        Me.lblFinal.Location = New System.Drawing.Point(256, 40)
+        Me.lblFinal.Margin = New System.Windows.Forms.Padding(3, 3, 2, 3)
+        Me.lblFinal.Name = "lblFinal"
+        Me.lblFinal.Size = New System.Drawing.Size(32, 13)
+        Me.lblFinal.TabIndex = 6
+        Me.lblFinal.Text = "Final:"
         '
         'mtxtSSN
         '
@@ -155,7 +155,7 @@ Partial Class frmGrades
         Me.Controls.Add(Me.btnQuit)
         Me.Controls.Add(Me.btnDisplay)
         Me.Controls.Add(Me.btnEnter)
-        Me.Controls.Add(Me.m)
+        Me.Controls.Add(Me.lblFinal)
         Me.Controls.Add(Me.lblMidterm)
         Me.Controls.Add(Me.lblSSN)
         Me.Controls.Add(Me.lblName)
