@@ -23,7 +23,7 @@ Partial Class frmCountries
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Me.blCountry = New System.Windows.Forms.Label()
+        Me.lblCountry = New System.Windows.Forms.Label()
         Me.txtName = New System.Windows.Forms.TextBox()
         Me.btnDisplay = New System.Windows.Forms.Button()
         Me.dgvOutput = New System.Windows.Forms.DataGridView()
@@ -35,14 +35,14 @@ Partial Class frmCountries
         CType(Me.MEGACITIESDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'blCountry
+        'lblCountry
         '
-        Me.blCountry.AutoSize = True
-        Me.blCountry.Location = New System.Drawing.Point(86, 9)
-        Me.blCountry.Name = "blCountry"
-        Me.blCountry.Size = New System.Drawing.Size(46, 13)
-        Me.blCountry.TabIndex = 0
-        Me.blCountry.Text = "Country:"
+        Me.lblCountry.AutoSize = True
+        Me.lblCountry.Location = New System.Drawing.Point(86, 9)
+        Me.lblCountry.Name = "lblCountry"
+        Me.lblCountry.Size = New System.Drawing.Size(46, 13)
+        Me.lblCountry.TabIndex = 0
+        Me.lblCountry.Text = "Country:"
         '
         'txtName
         '
@@ -93,7 +93,7 @@ Partial Class frmCountries
         Me.Controls.Add(Me.dgvOutput)
         Me.Controls.Add(Me.btnDisplay)
         Me.Controls.Add(Me.txtName)
-        Me.Controls.Add(Me.blCountry)
+        Me.Controls.Add(Me.lblCountry)
         Me.Name = "frmCountries"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Megacities"
@@ -104,7 +104,7 @@ Partial Class frmCountries
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents blCountry As System.Windows.Forms.Label
+    Friend WithEvents lblCountry As System.Windows.Forms.Label
     Friend WithEvents txtName As System.Windows.Forms.TextBox
     Friend WithEvents btnDisplay As System.Windows.Forms.Button
     Friend WithEvents dgvOutput As System.Windows.Forms.DataGridView
