@@ -1,6 +1,6 @@
 Public Class frmCities
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmCities_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.CitiesTableAdapter.Fill(Me.MegacitiesDataSet.Cities)
 
     End Sub
